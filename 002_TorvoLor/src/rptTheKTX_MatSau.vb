@@ -89,8 +89,8 @@ Public Class rptTheKTX_MatSau
         ' With no students both columns get an empty table but are still bound and still receive
         ' the signing date.
         report_khac1.DataSource = dt.DefaultView
-        report_khac1.Binding()
         report_khac1.setNgayKi(Me.ngayKy)
+        report_khac1.Binding()
     End Sub
 
     Private Sub XrSubreport2_BeforePrint_1(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
@@ -155,7 +155,7 @@ Public Class rptTheKTX_MatSau
 
 
         report_khac2.DataSource = dt.DefaultView
-        report_khac2.Binding()
         report_khac2.setNgayKi(Me.ngayKy)
+        report_khac2.Binding()
     End Sub
 End Class
