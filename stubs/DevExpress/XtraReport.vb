@@ -56,14 +56,15 @@ Namespace DevExpress.XtraReports.UI
 
         ''' <summary>
         ''' Bands that stand at the same height (such as two sub-reports side by side) share a line,
-        ''' left to right; a band's texts go top to bottom, left to right, separated by tabs.
+        ''' left to right; a band's texts go top to bottom (to the nearest unit), left to right,
+        ''' separated by tabs.
         ''' </summary>
         Public Sub ExportToText(path As String)
             If document Is Nothing Then CreateDocument()
             Dim lines = From band In document Where band.Texts.Count > 0
                         Group band By band.Top Into Line = Group Order By Top
                         Select String.Join(vbTab, From printed In Line From text In printed.Texts
-                                                  Order By printed.Left, text.Item2, text.Item1
+                                                  Order By printed.Left, Math.Round(text.Item2), text.Item1
                                                   Select text.Item3.Replace(vbCrLf, " ").Replace(vbLf, " "))
             File.WriteAllLines(path, lines, New UTF8Encoding(False))
         End Sub
