@@ -128,12 +128,12 @@ Public Class rptBangDiemRL
 
                     'Load ky luat cua sv
                     For Each dr As DataRow In dvKyLuat.ToTable().Copy().Rows
-                        ' Rows are joined with a line break and no leading break. All Hanh_vi
-                        ' values come first, then all Noi_dung values.
+                        ' Rows are joined with a line break and no leading break. The disciplines'
+                        ' Hanh_vi values come first, then the awards' Noi_dung values.
                         kyluat = kyluat + IIf(kyluat.Equals(""), dr("Hanh_vi"), vbNewLine & dr("Hanh_vi"))
                     Next
 
-                    For Each dr As DataRow In dvKyLuat.ToTable().Copy().Rows
+                    For Each dr As DataRow In dvKThuong.ToTable().Copy().Rows
                         kyluat = kyluat + IIf(kyluat.Equals(""), dr("Noi_dung"), vbNewLine & dr("Noi_dung"))
                     Next
                     drNewRow("Khen_thuong_Ky_luat") = kyluat
@@ -161,7 +161,7 @@ Public Class rptBangDiemRL
                     kyluat = kyluat + IIf(kyluat.Equals(""), dr("Hanh_vi"), vbNewLine & dr("Hanh_vi"))
                 Next
 
-                For Each dr As DataRow In dvKyLuat.ToTable().Copy().Rows
+                For Each dr As DataRow In dvKThuong.ToTable().Copy().Rows
                     kyluat = kyluat + IIf(kyluat.Equals(""), dr("Noi_dung"), vbNewLine & dr("Noi_dung"))
                 Next
                 drNewRow("Khen_thuong_Ky_luat") = kyluat
