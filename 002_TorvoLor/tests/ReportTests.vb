@@ -151,12 +151,8 @@ Public Class ReportTests
     End Sub
 
     Private Shared Function Students(count As Integer) As DataView
-        Dim table As DataTable = Printed.Table({"Ho_ten", "Ngay_sinh", "Ten_lop", "Khoa_hoc", "Dia_chi_tt", "Ten_khoa", "Ma_sv", "Anh", "Ten_nganh"}, {"", #1/1/2005#, "", "2023-2027", "Bình Định", "Khoa Toán", "", Nothing, "Sư phạm Toán"})
-        table.Rows.Clear()
-        For i As Integer = 1 To count
-            table.Rows.Add("SV-" & i, #1/1/2005#, "L-" & i, "2023-2027", "Bình Định", "Khoa Toán", "M" & i, DBNull.Value, "Sư phạm Toán")
-        Next
-        Return table.DefaultView
+        Return Table({"Ho_ten", "Ngay_sinh", "Ten_lop", "Khoa_hoc", "Dia_chi_tt", "Ten_khoa", "Ma_sv", "Anh", "Ten_nganh"},
+            Enumerable.Range(1, count).Select(Function(i) New Object() {"SV-" & i, #1/1/2005#, "L-" & i, "2023-2027", "Bình Định", "Khoa Toán", "M" & i, Nothing, "Sư phạm Toán"}).ToArray()).DefaultView
     End Function
 
     ''' <summary>Per printed line, the cards in it, left to right, by the texts that start with prefix.</summary>
