@@ -50,11 +50,12 @@ Public Class HttpDownload
     End Sub
 
     Public Sub Download()
+        ' Declared outside the Try, so the Catch can close what a failed read or write left open.
+        Dim rdst As Stream = Nothing
+        Dim fs As FileStream = Nothing
         Try
             Dim buf As Byte()
             Dim sz As Integer
-            Dim rdst As Stream
-            Dim fs As FileStream
             ReDim buf(Max_leng)
             rdst = res.GetResponseStream
             fs = New FileStream(_file_out, FileMode.Create)
@@ -72,6 +73,8 @@ Public Class HttpDownload
             ' Set only after both streams close, so it stays False if anything throws.
             _download_complete = True
         Catch e As Exception
+            If fs IsNot Nothing Then fs.Close()
+            If rdst IsNot Nothing Then rdst.Close()
             Throw e
         End Try
     End Sub

@@ -13,6 +13,8 @@ Public Class FileServer
     Private ReadOnly listener As New TcpListener(IPAddress.Loopback, 0)
     Public ReadOnly Files As New Dictionary(Of String, Byte())
     Public ReadOnly Targets As New List(Of String)
+    ''' <summary>Per path, the bytes sent before the connection is reset; the whole length is still announced.</summary>
+    Public ReadOnly DroppedAfter As New Dictionary(Of String, Integer)
 
     Public Sub New()
         listener.Start()
@@ -46,13 +48,22 @@ Public Class FileServer
                     End SyncLock
                     Dim body As Byte() = Nothing
                     Dim status As String = "200 OK"
-                    If Not Files.TryGetValue(New Uri(New Uri("http://server"), target).AbsolutePath, body) Then
+                    Dim path As String = New Uri(New Uri("http://server"), target).AbsolutePath
+                    If Not Files.TryGetValue(path, body) Then
                         status = "404 Not Found"
                         body = New Byte() {}
                     End If
+                    Dim sent As Integer
+                    If Not DroppedAfter.TryGetValue(path, sent) Then sent = body.Length
                     Dim head As Byte() = Encoding.ASCII.GetBytes("HTTP/1.1 " & status & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
                     stream.Write(head, 0, head.Length)
-                    stream.Write(body, 0, body.Length)
+                    stream.Write(body, 0, sent)
+                    If sent < body.Length Then
+                        ' The client reads what was sent, then the connection is reset.
+                        Thread.Sleep(500)
+                        client.Client.LingerState = New LingerOption(True, 0)
+                        client.Client.Close()
+                    End If
                 End Using
             Loop
         Catch ex As SocketException

@@ -47,6 +47,21 @@ Public Class HttpDownloadTests
     End Sub
 
     <Test>
+    Public Sub AConnectionDroppedMidwayFailsAndLeavesTheFileFreeForTheNextTry()
+        server.Files("/file.txt") = Text.Encoding.ASCII.GetBytes("the whole file")
+        server.DroppedAfter("/file.txt") = 5
+
+        Dim down As New Global.HttpDownload.HttpDownload(server.Url & "/file.txt", target, "1", "", "", "", "")
+        Assert.Throws(Of Net.WebException)(Sub() down.Download())
+        Assert.IsFalse(down.Download_complete)
+
+        server.DroppedAfter.Clear()
+        Dim again As New Global.HttpDownload.HttpDownload(server.Url & "/file.txt", target, "1", "", "", "", "")
+        again.Download()
+        Assert.AreEqual("the whole file", File.ReadAllText(target))
+    End Sub
+
+    <Test>
     Public Sub AMissingFileFailsInTheConstructor()
         Dim ex As Net.WebException = Assert.Throws(Of Net.WebException)(Sub()
                                                                                   Dim down As New Global.HttpDownload.HttpDownload(server.Url & "/missing.txt", target, "1", "", "", "", "")
