@@ -119,7 +119,7 @@ Partial Public Class FRM_AutoUpdate
             For i = 0 To fname.Count - 1
                 Dim file1 As String = url + "/" + fname(i)
                 Dim filename As String = fname(i)
-                Dim tmp() As String = filename.Split("/")
+                Dim tmp() As String = filename.Split("/"c, "\"c)
                 filename = System.AppDomain.CurrentDomain.BaseDirectory & tmp(tmp.Length - 1)
                 'xoa file cu con ton tai
                 If File.Exists(filename) Then Kill(filename)
@@ -157,5 +157,6 @@ Partial Public Class FRM_AutoUpdate
         Dim aGB As System.Drawing.Brush
         aGB = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.FromArgb(100, 0, 102, 204), Color.FromArgb(100, 153, 204, 255), 90.0F)
         e.Graphics.FillRectangle(aGB, 0, 0, Me.Width, Me.Height)
+        aGB.Dispose()
     End Sub
 End Class

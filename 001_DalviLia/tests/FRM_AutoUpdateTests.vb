@@ -15,9 +15,10 @@ Public Class FRM_AutoUpdateTests
     <SetUp>
     Public Sub Start()
         server = New FileServer()
-        server.Files("/MiraTixSetupServer.ini") = Encoding.ASCII.GetBytes("[MIRATIX_UPDATE]" & vbCrLf & "VersionID=7" & vbCrLf & "file0=ChangeLog.txt" & vbCrLf & "file1=data/Settings.xml" & vbCrLf)
+        server.Files("/MiraTixSetupServer.ini") = Encoding.ASCII.GetBytes("[MIRATIX_UPDATE]" & vbCrLf & "VersionID=7" & vbCrLf & "file0=ChangeLog.txt" & vbCrLf & "file1=data/Settings.xml" & vbCrLf & "file2=docs\Guide.txt" & vbCrLf)
         server.Files("/ChangeLog.txt") = Encoding.ASCII.GetBytes("version 7")
         server.Files("/data/Settings.xml") = Encoding.ASCII.GetBytes("<Settings Version=""7"" />")
+        server.Files("/docs/Guide.txt") = Encoding.ASCII.GetBytes("guide 7")
         WriteSettings(server.Url)
         File.Delete(Path.Combine(folder, "MainProgram.log"))
         dialogs = New List(Of String)
@@ -31,7 +32,7 @@ Public Class FRM_AutoUpdateTests
         closer.Dispose()
         If form IsNot Nothing Then form.Dispose()
         server.Dispose()
-        For Each name As String In {"ChangeLog.txt", "Settings.xml", "MiraTixSetupServer.ini"}
+        For Each name As String In {"ChangeLog.txt", "Settings.xml", "Guide.txt", "MiraTixSetupServer.ini"}
             File.Delete(Path.Combine(folder, name))
         Next
     End Sub
@@ -68,7 +69,7 @@ Public Class FRM_AutoUpdateTests
         Open()
 
         Dim list As ListBox = CType(form.Controls("lstFile"), ListBox)
-        CollectionAssert.AreEqual({"ChangeLog.txt", "data/Settings.xml"}, list.Items.Cast(Of String)())
+        CollectionAssert.AreEqual({"ChangeLog.txt", "data/Settings.xml", "docs\Guide.txt"}, list.Items.Cast(Of String)())
         Assert.IsTrue(form.Controls("cmdStart").Enabled)
         Assert.IsEmpty(dialogs)
     End Sub
@@ -89,6 +90,8 @@ Public Class FRM_AutoUpdateTests
 
         Assert.AreEqual("version 7", File.ReadAllText(Path.Combine(folder, "ChangeLog.txt")))
         Assert.AreEqual("<Settings Version=""7"" />", File.ReadAllText(Path.Combine(folder, "Settings.xml")))
+        ' A name listed with Windows' separator also lands beside the program.
+        Assert.AreEqual("guide 7", File.ReadAllText(Path.Combine(folder, "Guide.txt")))
         StringAssert.Contains("VersionID=7", File.ReadAllText(Path.Combine(folder, "MiraTixSetup.ini")))
         CollectionAssert.AreEqual({"CAP NHAT PHIEN BAN MOI"}, dialogs)
         Assert.IsTrue(MainProgramStarted())
