@@ -777,56 +777,56 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         'STongTT
         '
         Me.STongTT.Name = "STongTT"
-        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary2.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STongTT.Summary = XrSummary2
         Me.STongTT.Weight = 0.5270695840938796R
         '
         'SXSTT
         '
         Me.SXSTT.Name = "SXSTT"
-        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary3.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SXSTT.Summary = XrSummary3
         Me.SXSTT.Weight = 0.47185604680590776R
         '
         'STotTT
         '
         Me.STotTT.Name = "STotTT"
-        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary4.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STotTT.Summary = XrSummary4
         Me.STotTT.Weight = 0.33465312123310664R
         '
         'SKhaTT
         '
         Me.SKhaTT.Name = "SKhaTT"
-        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary5.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SKhaTT.Summary = XrSummary5
         Me.SKhaTT.Weight = 0.366408069354422R
         '
         'STBKTT
         '
         Me.STBKTT.Name = "STBKTT"
-        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary6.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STBKTT.Summary = XrSummary6
         Me.STBKTT.Weight = 0.4426201459938861R
         '
         'STBTT
         '
         Me.STBTT.Name = "STBTT"
-        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary7.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.STBTT.Summary = XrSummary7
         Me.STBTT.Weight = 0.41967549375868046R
         '
         'SYeuTT
         '
         Me.SYeuTT.Name = "SYeuTT"
-        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary8.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SYeuTT.Summary = XrSummary8
         Me.SYeuTT.Weight = 0.41246700889783083R
         '
         'SKemTT
         '
         Me.SKemTT.Name = "SKemTT"
-        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary9.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.SKemTT.Summary = XrSummary9
         Me.SKemTT.Weight = 0.3908961151928487R
         '
@@ -846,7 +846,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PXSTT.Name = "PXSTT"
         XrSummary10.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary10.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PXSTT.Summary = XrSummary10
         Me.PXSTT.Weight = 0.47185587918231775R
         '
@@ -854,7 +854,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PTotTT.Name = "PTotTT"
         XrSummary11.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary11.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PTotTT.Summary = XrSummary11
         Me.PTotTT.Weight = 0.33465312123310664R
         '
@@ -862,7 +862,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PKhaTT.Name = "PKhaTT"
         XrSummary12.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary12.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PKhaTT.Summary = XrSummary12
         Me.PKhaTT.Weight = 0.366408069354422R
         '
@@ -870,7 +870,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PTBKTT.Name = "PTBKTT"
         XrSummary13.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary13.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PTBKTT.Summary = XrSummary13
         Me.PTBKTT.Weight = 0.4426201459938861R
         '
@@ -878,7 +878,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PTBTT.Name = "PTBTT"
         XrSummary14.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary14.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PTBTT.Summary = XrSummary14
         Me.PTBTT.Weight = 0.4196758290058603R
         '
@@ -886,7 +886,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PYeuTT.Name = "PYeuTT"
         XrSummary15.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary15.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PYeuTT.Summary = XrSummary15
         Me.PYeuTT.Weight = 0.412466673650651R
         '
@@ -894,7 +894,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         '
         Me.PKemTT.Name = "PKemTT"
         XrSummary16.Func = DevExpress.XtraReports.UI.SummaryFunc.Custom
-        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Page
+        XrSummary16.Running = DevExpress.XtraReports.UI.SummaryRunning.Report
         Me.PKemTT.Summary = XrSummary16
         Me.PKemTT.Weight = 0.3908961990046437R
         '
@@ -912,6 +912,7 @@ Partial Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
         'GroupHeader1
         '
         Me.GroupHeader1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable2, Me.Ten_khoa})
+        Me.GroupHeader1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("Ten_khoa")})
         Me.GroupHeader1.HeightF = 109.0!
         Me.GroupHeader1.Name = "GroupHeader1"
         '

@@ -100,15 +100,6 @@ Public Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
     End Sub
 
     ''' <summary>
-    ''' Groups the rows by Ten_khoa, so GroupFooter1 and the group-running summaries break on each
-    ''' faculty.
-    ''' </summary>
-    Private Sub GroupHeader1_BeforePrint(sender As Object, e As PrintEventArgs) Handles GroupHeader1.BeforePrint
-        Dim groupKhoa As New DevExpress.XtraReports.UI.GroupField("Ten_khoa")
-        GroupHeader1.GroupFields.Add(groupKhoa)
-    End Sub
-
-    ''' <summary>
     ''' The group percentage is this grade's faculty count over the faculty's So_luong total, both
     ''' taken from PK's row accumulation.
     ''' </summary>
@@ -353,8 +344,8 @@ Public Class GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa
     End Sub
 
     ''' <summary>
-    ''' PKemTT's summary runs per page in the designer, so these counters restart with every page's
-    ''' range.
+    ''' PKemTT's summary runs over the whole report in the designer, so these counters start once
+    ''' and total every row.
     ''' </summary>
     Private Sub PKemTT_SummaryReset(sender As Object, e As EventArgs) Handles PKemTT.SummaryReset
         TongTT = 0

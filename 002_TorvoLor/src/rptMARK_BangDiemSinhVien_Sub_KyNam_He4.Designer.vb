@@ -190,6 +190,7 @@ Partial Class rptMARK_BangDiemSinhVien_Sub_KyNam_He4
         'GroupHeader1
         '
         Me.GroupHeader1.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.XrTable1})
+        Me.GroupHeader1.GroupFields.AddRange(New DevExpress.XtraReports.UI.GroupField() {New DevExpress.XtraReports.UI.GroupField("ThongTin_Ky")})
         Me.GroupHeader1.HeightF = 25.0!
         Me.GroupHeader1.Name = "GroupHeader1"
         '

@@ -23,11 +23,4 @@ Public Class rptMARK_BangDiemSinhVien_Sub_KyNam_He4
         Header_ky.DataBindings.Add("Text", Me.DataSource, "ThongTin_Ky")
         Footer_ky.DataBindings.Add("Text", Me.DataSource, "ThongTin_Diem")
     End Sub
-    ''' <summary>
-    ''' Groups rows by ThongTin_Ky, so each distinct term text gets its own header and footer.
-    ''' </summary>
-    Private Sub GroupHeader1_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles GroupHeader1.BeforePrint
-        Dim ttky As New DevExpress.XtraReports.UI.GroupField("ThongTin_Ky")
-        GroupHeader1.GroupFields.Add(ttky)
-    End Sub
 End Class

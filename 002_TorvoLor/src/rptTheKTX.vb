@@ -11,7 +11,7 @@ Public Class rptTheKTX
     Dim HT As Double = 0.0#
     ''' <summary>
     ''' mLT shifts both card columns sideways and mHT becomes the top margin height, both in the
-    ''' report's units. Zero keeps the designer layout.
+    ''' report's units. The right column always stands 400 units right of the left one.
     ''' </summary>
     Public Sub New(ByVal dv As DataView, ByVal Tieu_de As String, Optional ByVal mLT As Double = 0.0#, Optional ByVal mHT As Double = 0.0#)
         ' This call is required by the Windows Form Designer.
@@ -86,9 +86,9 @@ Public Class rptTheKTX
     End Sub
 
     Private Sub XrSubreport2_BeforePrint(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
-        ' Offset from the left subreport's LeftF, so LT moves both columns and 400 keeps the gap
-        ' between them.
-        XrSubreport2.LeftF = XrSubreport1.LeftF + 400
+        ' Offset from LT, the left column's place, whichever handler runs first, so LT moves both
+        ' columns and 400 keeps the gap between them.
+        XrSubreport2.LeftF = LT + 400
         Dim rp As rptTheKTX_SubRight = CType(XrSubreport2.ReportSource, rptTheKTX_SubRight)
         Dim dt As New DataTable
         dt.Columns.Add("Ho_ten", GetType(System.String))

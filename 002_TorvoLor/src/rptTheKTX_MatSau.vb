@@ -95,9 +95,9 @@ Public Class rptTheKTX_MatSau
 
     Private Sub XrSubreport2_BeforePrint_1(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
         Dim report_khac2 As rptTheKTX_SubRight_MatSau
-        ' The right column is placed 400 units from XrSubreport1.LeftF, which holds LS only once
-        ' the left handler has run.
-        Me.XrSubreport2.LeftF = Me.XrSubreport1.LeftF + 400
+        ' The right column is placed 400 units from the left column's LS, whichever handler runs
+        ' first.
+        Me.XrSubreport2.LeftF = LS + 400
         report_khac2 = Me.XrSubreport2.ReportSource
 
         Dim dt As New DataTable

@@ -217,8 +217,8 @@ Partial Class rpt_GiayGoiNhapHoc
             Or DevExpress.XtraPrinting.BorderSide.Right), DevExpress.XtraPrinting.BorderSide)
         Me.X7.Name = "X7"
         Me.X7.StylePriority.UseBorders = False
+        Me.X7.Text = "X7"
         Me.X7.Weight = 0.4942057867081888R
-        Me.X7.XlsxFormatString = "X7"
         '
         'Tieu_de_nguoi_ky4
         '

@@ -616,7 +616,7 @@ Partial Class rpt_GiayGoiNhapHoc_fix
         Me.XrLabel25.SizeF = New System.Drawing.SizeF(754.9995!, 21.95836!)
         Me.XrLabel25.StylePriority.UseFont = False
         Me.XrLabel25.StylePriority.UseTextAlignment = False
-        Me.XrLabel25.Text = "Lưu ý: Học viên lưu Phiếu nhập học này suốt khóa học để làm cơ sở đối chiếu khi cần thiết" & vbCrLf & vbCrLf & "cần thiết."
+        Me.XrLabel25.Text = "Lưu ý: Học viên lưu Phiếu nhập học này suốt khóa học để làm cơ sở đối chiếu khi cần thiết."
         Me.XrLabel25.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         Me.XrLabel24.Font = New System.Drawing.Font("Times New Roman", 11.0!)
         Me.XrLabel24.LocationFloat = New DevExpress.Utils.PointFloat(10.0007!, 78.99987!)

@@ -16,19 +16,31 @@ Public Class ReportTests
     Public Sub ThongKeTheoKhoaSumsEachFacultyWithItsPercentagesAndTotalsTheReport()
         Dim classes As DataTable = Table({"Ten_khoa", "Ma_lop", "So_luong", "SX", "Tot", "Kha", "TBK", "TB", "Yeu", "Kem"},
             {"Khoa Toán", "TO01", 30, 3, 7, 10, 5, 3, 2, 0},
-            {"Khoa Toán", "TO02", 20, 2, 4, 8, 3, 2, 1, 0},
             {"Khoa Văn", "VA01", 25, 1, 5, 9, 6, 2, 1, 1},
-            {"Khoa Lý", "LY01", 0, 0, 0, 0, 0, 0, 0, 0})
+            {"Khoa Lý", "LY01", 0, 0, 0, 0, 0, 0, 0, 0},
+            {"Khoa Toán", "TO02", 20, 2, 4, 8, 3, 2, 1, 0})
 
         Dim printed As String() = Lines(New GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa(classes.DefaultView, "Học kỳ 1"))
 
-        ' Rows are numbered within their faculty.
-        CollectionAssert.AreEqual({"1", "2", "1", "1"}, printed.Where(Function(line) line Like "#" & vbTab & "??0#" & vbTab & "*").Select(Function(line) Cells(line)(0)))
+        ' Rows are grouped by faculty, in the faculties' order, and numbered within their faculty.
+        CollectionAssert.AreEqual({"Khoa Lý", "Khoa Toán", "Khoa Văn"}, printed.Where(Function(line) line.Contains(vbTab & "STT" & vbTab)).Select(Function(line) Cells(line)(0)))
+        CollectionAssert.AreEqual({"1", "1", "2", "1"}, printed.Where(Function(line) line Like "#" & vbTab & "??0#" & vbTab & "*").Select(Function(line) Cells(line)(0)))
         Dim sums As String() = printed.Where(Function(line) line.StartsWith("TỔNG SỐ" & vbTab)).ToArray()
-        Assert.AreEqual("TỔNG SỐ|50|5|11|18|8|5|3|0|TỶ LỆ % THEO KHOA|10%|22%|36%|16%|10%|6%|0%", sums(0).Replace(vbTab, "|"))
-        Assert.AreEqual("TỔNG SỐ|25|1|5|9|6|2|1|1|TỶ LỆ % THEO KHOA|4%|20%|36%|24%|8%|4%|4%", sums(1).Replace(vbTab, "|"))
-        Assert.AreEqual("TỔNG SỐ|0|0|0|0|0|0|0|0|TỶ LỆ % THEO KHOA|0%|0%|0%|0%|0%|0%|0%", sums(2).Replace(vbTab, "|"))
+        Assert.AreEqual("TỔNG SỐ|0|0|0|0|0|0|0|0|TỶ LỆ % THEO KHOA|0%|0%|0%|0%|0%|0%|0%", sums(0).Replace(vbTab, "|"))
+        Assert.AreEqual("TỔNG SỐ|50|5|11|18|8|5|3|0|TỶ LỆ % THEO KHOA|10%|22%|36%|16%|10%|6%|0%", sums(1).Replace(vbTab, "|"))
+        Assert.AreEqual("TỔNG SỐ|25|1|5|9|6|2|1|1|TỶ LỆ % THEO KHOA|4%|20%|36%|24%|8%|4%|4%", sums(2).Replace(vbTab, "|"))
         StringAssert.Contains("TỔNG SỐ|75|6|16|27|14|7|4|1|TỶ LỆ %|8%|21.33%|36%|18.67%|9.33%|5.33%|1.33%", printed.Last().Replace(vbTab, "|"))
+    End Sub
+
+    <Test>
+    Public Sub ThongKeTheoKhoaTotalsTheRowsOfEveryPage()
+        ' Sixty classes take more than one page.
+        Dim classes As DataTable = Table({"Ten_khoa", "Ma_lop", "So_luong", "SX", "Tot", "Kha", "TBK", "TB", "Yeu", "Kem"},
+            Enumerable.Range(1, 60).Select(Function(i) New Object() {"Khoa Toán", "TO" & i, 10, 1, 2, 3, 1, 1, 1, 1}).ToArray())
+
+        Dim printed As String() = Lines(New GALRARO_ThongKeDanhGiaRenLuyenTheoKhoa(classes.DefaultView, "Học kỳ 1"))
+
+        StringAssert.Contains("TỔNG SỐ|600|60|120|180|60|60|60|60|TỶ LỆ %|10%|20%|30%|10%|10%|10%|10%", printed.Last().Replace(vbTab, "|"))
     End Sub
 
     <Test>

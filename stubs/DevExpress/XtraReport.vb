@@ -1,7 +1,7 @@
 ' Stand-in for the commercial reporting library (DevExpress), which no registry serves: the
 ' report itself. It renders nothing; it runs a report's printing as the library does (bands in
-' order, a Detail a row of DataSource, groups, bindings, summaries, events, sub-reports) on one
-' page, and ExportToText writes the printed texts, one line per printed band.
+' order, a Detail a row of DataSource, groups, bindings, summaries, events, sub-reports, pages),
+' and ExportToText writes the printed texts, one line per printed band.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports System.IO
@@ -51,7 +51,7 @@ Namespace DevExpress.XtraReports.UI
 
         Public Sub CreateDocument()
             document = New List(Of PrintedBand)
-            PrintReport(0, 0, document)
+            PrintReport(0, 0, document, True)
         End Sub
 
         ''' <summary>
@@ -107,40 +107,72 @@ Namespace DevExpress.XtraReports.UI
             Return Bands.OfType(Of T)().FirstOrDefault()
         End Function
 
-        Private Function GroupValues(row As DataRowView, header As GroupHeaderBand) As String
-            Return String.Join(vbNullChar, header.GroupFields.Select(Function(field) Convert.ToString(row(field.FieldName))))
+        Private Shared Function GroupValues(row As DataRowView, fields As List(Of GroupField)) As String
+            Return String.Join(vbNullChar, fields.Select(Function(field) Convert.ToString(row(field.FieldName))))
         End Function
 
-        ''' <summary>Prints the report at (left, top) of the page and returns the height it takes.</summary>
-        Private Function PrintReport(left As Single, top As Single, document As List(Of PrintedBand)) As Single
+        ''' <summary>
+        ''' Prints the report at (left, top) of the page and returns the height it takes. Groups are
+        ''' the header's GroupFields as printing starts, rows sorted by them in ascending order. The
+        ''' report the host prints (paged) goes on a new page where a band would cross the bottom
+        ''' margin, and its page-running summaries restart there.
+        ''' </summary>
+        Private Function PrintReport(left As Single, top As Single, document As List(Of PrintedBand), Optional paged As Boolean = False) As Single
             Dim rows As List(Of DataRowView) = RowsOf(DataSource)
             If DataSource Is Nothing Then rows.Add(Nothing)
             Dim summaryControls As List(Of XRLabel) = Summaries()
             Dim header As GroupHeaderBand = BandOf(Of GroupHeaderBand)()
             Dim footer As GroupFooterBand = BandOf(Of GroupFooterBand)()
+            Dim fields As List(Of GroupField) = If(header Is Nothing, New List(Of GroupField), header.GroupFields.ToList())
+            If fields.Count > 0 AndAlso DataSource IsNot Nothing Then
+                Dim sorted As IOrderedEnumerable(Of DataRowView) = rows.OrderBy(Function(row) 0)
+                For Each field As GroupField In fields
+                    sorted = sorted.ThenBy(Function(row) row(field.FieldName), Comparer(Of Object).Default)
+                Next
+                rows = sorted.ToList()
+            End If
             Dim y As Single = top
+            Dim pageTop As Single = top
+            Dim bottomMargin As Single = If(BandOf(Of BottomMarginBand)() Is Nothing, 0, BandOf(Of BottomMarginBand)().HeightF)
+            Dim breakIfFull As Action(Of Band) =
+                Sub(band)
+                    If Not paged OrElse PageHeight <= 0 OrElse band Is Nothing OrElse y + band.HeightF <= pageTop + PageHeight - bottomMargin Then Return
+                    PrintBand(BandOf(Of BottomMarginBand)(), left, pageTop + PageHeight - bottomMargin, document)
+                    pageTop += PageHeight
+                    y = pageTop
+                    summaryControls.Where(Function(control) control.Summary.Running = SummaryRunning.Page).ToList().ForEach(Sub(control) control.OnSummaryReset())
+                    For Each pageBand As Band In {BandOf(Of TopMarginBand)(), BandOf(Of PageHeaderBand)()}
+                        y += PrintBand(pageBand, left, y, document)
+                    Next
+                End Sub
+            Dim print As Action(Of Band) =
+                Sub(band)
+                    breakIfFull(band)
+                    y += PrintBand(band, left, y, document)
+                End Sub
             current = rows.FirstOrDefault()
             summaryControls.ForEach(Sub(control) control.OnSummaryReset())
             For Each band As Band In {BandOf(Of TopMarginBand)(), BandOf(Of ReportHeaderBand)(), BandOf(Of PageHeaderBand)()}
-                y += PrintBand(band, left, y, document)
+                print(band)
             Next
             For i As Integer = 0 To rows.Count - 1
                 current = rows(i)
-                If header IsNot Nothing AndAlso (i = 0 OrElse GroupValues(rows(i - 1), header) <> GroupValues(current, header)) Then
+                If header IsNot Nothing AndAlso (i = 0 OrElse GroupValues(rows(i - 1), fields) <> GroupValues(current, fields)) Then
                     summaryControls.Where(Function(control) control.Summary.Running = SummaryRunning.Group).ToList().ForEach(Sub(control) control.OnSummaryReset())
-                    y += PrintBand(header, left, y, document)
+                    print(header)
                 End If
+                ' A row counts on the page that prints it.
+                breakIfFull(BandOf(Of DetailBand)())
                 For Each control As XRLabel In summaryControls
                     control.OnSummaryRowChanged(If(control.DataBindings.Contains("Text"), BoundValue(control.DataBindings("Text")), Nothing))
                 Next
-                y += PrintBand(BandOf(Of DetailBand)(), left, y, document)
-                If footer IsNot Nothing AndAlso (i = rows.Count - 1 OrElse (header IsNot Nothing AndAlso GroupValues(current, header) <> GroupValues(rows(i + 1), header))) Then
-                    y += PrintBand(footer, left, y, document)
+                print(BandOf(Of DetailBand)())
+                If footer IsNot Nothing AndAlso (i = rows.Count - 1 OrElse (header IsNot Nothing AndAlso GroupValues(current, fields) <> GroupValues(rows(i + 1), fields))) Then
+                    print(footer)
                 End If
             Next
-            For Each band As Band In {BandOf(Of ReportFooterBand)(), BandOf(Of BottomMarginBand)()}
-                y += PrintBand(band, left, y, document)
-            Next
+            print(BandOf(Of ReportFooterBand)())
+            y += PrintBand(BandOf(Of BottomMarginBand)(), left, y, document)
             Return y - top
         End Function
 
