@@ -123,6 +123,8 @@ Namespace DevExpress.XtraReports.UI
             Dim summaryControls As List(Of XRLabel) = Summaries()
             Dim header As GroupHeaderBand = BandOf(Of GroupHeaderBand)()
             Dim footer As GroupFooterBand = BandOf(Of GroupFooterBand)()
+            Dim detail As DetailBand = BandOf(Of DetailBand)()
+            Dim bottomMarginBand As BottomMarginBand = BandOf(Of BottomMarginBand)()
             Dim fields As List(Of GroupField) = If(header Is Nothing, New List(Of GroupField), header.GroupFields.ToList())
             If fields.Count > 0 AndAlso DataSource IsNot Nothing Then
                 Dim sorted As IOrderedEnumerable(Of DataRowView) = rows.OrderBy(Function(row) 0)
@@ -133,14 +135,16 @@ Namespace DevExpress.XtraReports.UI
             End If
             Dim y As Single = top
             Dim pageTop As Single = top
-            Dim bottomMargin As Single = If(BandOf(Of BottomMarginBand)() Is Nothing, 0, BandOf(Of BottomMarginBand)().HeightF)
+            Dim bottomMargin As Single = If(bottomMarginBand Is Nothing, 0, bottomMarginBand.HeightF)
+            Dim reset As Action(Of SummaryRunning) =
+                Sub(running) summaryControls.Where(Function(control) control.Summary.Running = running).ToList().ForEach(Sub(control) control.OnSummaryReset())
             Dim breakIfFull As Action(Of Band) =
                 Sub(band)
                     If Not paged OrElse PageHeight <= 0 OrElse band Is Nothing OrElse y + band.HeightF <= pageTop + PageHeight - bottomMargin Then Return
-                    PrintBand(BandOf(Of BottomMarginBand)(), left, pageTop + PageHeight - bottomMargin, document)
+                    PrintBand(bottomMarginBand, left, pageTop + PageHeight - bottomMargin, document)
                     pageTop += PageHeight
                     y = pageTop
-                    summaryControls.Where(Function(control) control.Summary.Running = SummaryRunning.Page).ToList().ForEach(Sub(control) control.OnSummaryReset())
+                    reset(SummaryRunning.Page)
                     For Each pageBand As Band In {BandOf(Of TopMarginBand)(), BandOf(Of PageHeaderBand)()}
                         y += PrintBand(pageBand, left, y, document)
                     Next
@@ -158,21 +162,21 @@ Namespace DevExpress.XtraReports.UI
             For i As Integer = 0 To rows.Count - 1
                 current = rows(i)
                 If header IsNot Nothing AndAlso (i = 0 OrElse GroupValues(rows(i - 1), fields) <> GroupValues(current, fields)) Then
-                    summaryControls.Where(Function(control) control.Summary.Running = SummaryRunning.Group).ToList().ForEach(Sub(control) control.OnSummaryReset())
+                    reset(SummaryRunning.Group)
                     print(header)
                 End If
                 ' A row counts on the page that prints it.
-                breakIfFull(BandOf(Of DetailBand)())
+                breakIfFull(detail)
                 For Each control As XRLabel In summaryControls
                     control.OnSummaryRowChanged(If(control.DataBindings.Contains("Text"), BoundValue(control.DataBindings("Text")), Nothing))
                 Next
-                print(BandOf(Of DetailBand)())
+                print(detail)
                 If footer IsNot Nothing AndAlso (i = rows.Count - 1 OrElse (header IsNot Nothing AndAlso GroupValues(current, fields) <> GroupValues(rows(i + 1), fields))) Then
                     print(footer)
                 End If
             Next
             print(BandOf(Of ReportFooterBand)())
-            y += PrintBand(BandOf(Of BottomMarginBand)(), left, y, document)
+            y += PrintBand(bottomMarginBand, left, y, document)
             Return y - top
         End Function
 
