@@ -36,72 +36,72 @@ Partial Public Class FRM_AutoUpdate
 
     Private Sub FRM_AutoUpdate_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
-            Dim LoginUses As New IniFile(System.AppDomain.CurrentDomain.BaseDirectory & "MiraTixSetup.ini")
-            url = LoginUses.ReadValue("MIRATIX_UPDATE", "URL")
-            RunFile = LoginUses.ReadValue("MIRATIX_UPDATE", "RunFile")
-            No_Proxy = LoginUses.ReadValue("MIRATIX_UPDATE", "No_Proxy")
-            Proxy_Name = LoginUses.ReadValue("MIRATIX_UPDATE", "Proxy_Name")
-            Proxy_Port = LoginUses.ReadValue("MIRATIX_UPDATE", "Proxy_Port")
-            Proxy_UserID = LoginUses.ReadValue("MIRATIX_UPDATE", "Proxy_UserID")
-            Proxy_Pass = LoginUses.ReadValue("MIRATIX_UPDATE", "Proxy_Pass")
+            Dim setupIni As New IniFile(System.AppDomain.CurrentDomain.BaseDirectory & "MiraTixSetup.ini")
+            url = setupIni.ReadValue("MIRATIX_UPDATE", "URL")
+            RunFile = setupIni.ReadValue("MIRATIX_UPDATE", "RunFile")
+            No_Proxy = setupIni.ReadValue("MIRATIX_UPDATE", "No_Proxy")
+            Proxy_Name = setupIni.ReadValue("MIRATIX_UPDATE", "Proxy_Name")
+            Proxy_Port = setupIni.ReadValue("MIRATIX_UPDATE", "Proxy_Port")
+            Proxy_UserID = setupIni.ReadValue("MIRATIX_UPDATE", "Proxy_UserID")
+            Proxy_Pass = setupIni.ReadValue("MIRATIX_UPDATE", "Proxy_Pass")
 
             If url <> "" And WebRequest.Create(url & "/MiraTixSetupServer.ini") Is Nothing Then
                 cmdStart.Enabled = False
                 MessageBox.Show("Không tìm thấy đường dẫn cập nhật tự động " & vbCrLf & "Bạn hãy liên hệ quản trị hệ thống.", "Thông báo", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End If
 
-            Dim thisKey As String = System.AppDomain.CurrentDomain.BaseDirectory() + "MiraTixSetupServer.ini"
+            Dim serverIniPath As String = System.AppDomain.CurrentDomain.BaseDirectory() + "MiraTixSetupServer.ini"
             Dim MyDown As HttpDownload.HttpDownload
-            MyDown = New HttpDownload.HttpDownload(url & "/MiraTixSetupServer.ini", thisKey, No_Proxy, Proxy_Name, Proxy_Port, Proxy_UserID, Proxy_Pass)
+            MyDown = New HttpDownload.HttpDownload(url & "/MiraTixSetupServer.ini", serverIniPath, No_Proxy, Proxy_Name, Proxy_Port, Proxy_UserID, Proxy_Pass)
             Do
                 MyDown.Download()
             Loop Until MyDown.Download_complete
-            Dim AutoUpdate As New IniFile(thisKey)
+            Dim serverIni As New IniFile(serverIniPath)
             Dim fileEntry As String
             fname = New ArrayList
-            VersionID_new = AutoUpdate.ReadValue("MIRATIX_UPDATE", "VersionID")
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file0")
+            VersionID_new = serverIni.ReadValue("MIRATIX_UPDATE", "VersionID")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file0")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file1")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file1")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file2")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file2")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file3")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file3")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file4")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file4")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file5")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file5")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file6")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file6")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file7")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file7")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file8")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file8")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file9")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file9")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file10")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file10")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file11")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file11")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file12")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file12")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file13")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file13")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file14")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file14")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file15")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file15")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file16")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file16")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file17")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file17")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file18")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file18")
             If fileEntry <> "" Then fname.Add(fileEntry)
-            fileEntry = AutoUpdate.ReadValue("MIRATIX_UPDATE", "file19")
+            fileEntry = serverIni.ReadValue("MIRATIX_UPDATE", "file19")
             If fileEntry <> "" Then fname.Add(fileEntry)
             lstFile.DataSource = fname
-            File.Delete(thisKey)
+            File.Delete(serverIniPath)
 
         Catch ex As Exception
             cmdStart.Enabled = False
@@ -114,18 +114,18 @@ Partial Public Class FRM_AutoUpdate
 
     Private Sub cmdStart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdStart.Click
         Try
-            Dim LoginUses As IniFile
+            Dim setupIni As IniFile
             Dim i As Integer
             For i = 0 To fname.Count - 1
-                Dim file1 As String = url + "/" + fname(i)
+                Dim fileUrl As String = url + "/" + fname(i)
                 Dim filename As String = fname(i)
                 Dim tmp() As String = filename.Split("/"c, "\"c)
                 filename = System.AppDomain.CurrentDomain.BaseDirectory & tmp(tmp.Length - 1)
                 'xoa file cu con ton tai
                 If File.Exists(filename) Then Kill(filename)
                 Dim MyDown As HttpDownload.HttpDownload
-                MyDown = New HttpDownload.HttpDownload(file1, filename, No_Proxy, Proxy_Name, Proxy_Port, Proxy_UserID, Proxy_Pass)
-                filenameLabel.Text = "Tên file : " & file1
+                MyDown = New HttpDownload.HttpDownload(fileUrl, filename, No_Proxy, Proxy_Name, Proxy_Port, Proxy_UserID, Proxy_Pass)
+                filenameLabel.Text = "Tên file : " & fileUrl
                 filesizeLabel.Text = "Dung lượng : " & Format(MyDown.File_Size, "###,###").ToString
                 prgDownload.Maximum = MyDown.File_Size
                 AddHandler MyDown.update_download_size, AddressOf update_progress
@@ -135,8 +135,8 @@ Partial Public Class FRM_AutoUpdate
             Next
             MsgBox("Bạn đã cập nhật thành công phiên bản mới nhất !", MsgBoxStyle.Information, "CAP NHAT PHIEN BAN MOI")
 
-            LoginUses = New IniFile(System.AppDomain.CurrentDomain.BaseDirectory & "MiraTixSetup.ini")
-            LoginUses.WriteValue("MIRATIX_UPDATE", "VersionID", VersionID_new)
+            setupIni = New IniFile(System.AppDomain.CurrentDomain.BaseDirectory & "MiraTixSetup.ini")
+            setupIni.WriteValue("MIRATIX_UPDATE", "VersionID", VersionID_new)
             Updated = True
             'mo chuong trinh chinh
             Shell(System.AppDomain.CurrentDomain.BaseDirectory.ToString & RunFile)
@@ -154,9 +154,9 @@ Partial Public Class FRM_AutoUpdate
     End Sub
     Private Sub FRM_AutoUpdate_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
         Dim rect As New Rectangle(0, 0, Me.Width, Me.Height)
-        Dim aGB As System.Drawing.Brush
-        aGB = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.FromArgb(100, 0, 102, 204), Color.FromArgb(100, 153, 204, 255), 90.0F)
-        e.Graphics.FillRectangle(aGB, 0, 0, Me.Width, Me.Height)
-        aGB.Dispose()
+        Dim gradientBrush As System.Drawing.Brush
+        gradientBrush = New System.Drawing.Drawing2D.LinearGradientBrush(rect, Color.FromArgb(100, 0, 102, 204), Color.FromArgb(100, 153, 204, 255), 90.0F)
+        e.Graphics.FillRectangle(gradientBrush, 0, 0, Me.Width, Me.Height)
+        gradientBrush.Dispose()
     End Sub
 End Class

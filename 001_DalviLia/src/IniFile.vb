@@ -37,7 +37,7 @@ Public Class IniFile
     Public Function ReadValue(ByVal section As String, _
         ByVal key As String) As String
         Dim temp As StringBuilder = New StringBuilder(255)
-        Dim i As Integer = GetPrivateProfileString(section, key, "", temp, _
+        GetPrivateProfileString(section, key, "", temp, _
             255, Me.path)
         Return temp.ToString
     End Function
