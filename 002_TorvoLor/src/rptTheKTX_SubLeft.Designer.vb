@@ -28,7 +28,7 @@ Partial Class rptTheKTX_SubLeft
         Me.XrLabel4 = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrLabel3 = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrLabel11 = New DevExpress.XtraReports.UI.XRLabel()
-        Me.haha = New DevExpress.XtraReports.UI.XRLabel()
+        Me.Cap_lai = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrLabel1 = New DevExpress.XtraReports.UI.XRLabel()
         Me.Ma_sv = New DevExpress.XtraReports.UI.XRLabel()
         Me.XrLabel7 = New DevExpress.XtraReports.UI.XRLabel()
@@ -47,7 +47,7 @@ Partial Class rptTheKTX_SubLeft
         'Detail
         '
         Me.Detail.BackColor = System.Drawing.Color.Transparent
-        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Tieu_de_bao_cao, Me.XrLine2, Me.XrLabel9, Me.XrLabel6, Me.XrLine1, Me.XrLabel4, Me.XrLabel3, Me.XrLabel11, Me.haha, Me.XrLabel1, Me.Ma_sv, Me.XrLabel7, Me.Dia_chi_tt, Me.XrLabel2, Me.Ngay_sinh, Me.XrLabel8, Me.image_SV, Me.Ho_ten, Me.XrPictureBox1})
+        Me.Detail.Controls.AddRange(New DevExpress.XtraReports.UI.XRControl() {Me.Tieu_de_bao_cao, Me.XrLine2, Me.XrLabel9, Me.XrLabel6, Me.XrLine1, Me.XrLabel4, Me.XrLabel3, Me.XrLabel11, Me.Cap_lai, Me.XrLabel1, Me.Ma_sv, Me.XrLabel7, Me.Dia_chi_tt, Me.XrLabel2, Me.Ngay_sinh, Me.XrLabel8, Me.image_SV, Me.Ho_ten, Me.XrPictureBox1})
         Me.Detail.Font = New System.Drawing.Font("Times New Roman", 9.75!)
         Me.Detail.HeightF = 230.5833!
         Me.Detail.Name = "Detail"
@@ -65,7 +65,7 @@ Partial Class rptTheKTX_SubLeft
         'XrLabel9
         '
         Me.XrLabel9.BorderColor = System.Drawing.Color.Navy
-        Me.XrLabel9.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel9.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel9.Font = New System.Drawing.Font("Times New Roman", 7.0!, System.Drawing.FontStyle.Bold)
         Me.XrLabel9.ForeColor = System.Drawing.Color.Black
         Me.XrLabel9.LocationFloat = New DevExpress.Utils.PointFloat(145.75!, 14.99999!)
@@ -83,7 +83,7 @@ Partial Class rptTheKTX_SubLeft
         'XrLabel6
         '
         Me.XrLabel6.BorderColor = System.Drawing.Color.Navy
-        Me.XrLabel6.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel6.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel6.Font = New System.Drawing.Font("Times New Roman", 6.5!, System.Drawing.FontStyle.Bold)
         Me.XrLabel6.ForeColor = System.Drawing.Color.Black
         Me.XrLabel6.LocationFloat = New DevExpress.Utils.PointFloat(145.75!, 0.0!)
@@ -107,7 +107,7 @@ Partial Class rptTheKTX_SubLeft
         'XrLabel4
         '
         Me.XrLabel4.BorderColor = System.Drawing.Color.Navy
-        Me.XrLabel4.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel4.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel4.Font = New System.Drawing.Font("Times New Roman", 7.0!, System.Drawing.FontStyle.Bold)
         Me.XrLabel4.ForeColor = System.Drawing.Color.Black
         Me.XrLabel4.LocationFloat = New DevExpress.Utils.PointFloat(8.0!, 14.99999!)
@@ -125,7 +125,7 @@ Partial Class rptTheKTX_SubLeft
         'XrLabel3
         '
         Me.XrLabel3.BorderColor = System.Drawing.Color.Navy
-        Me.XrLabel3.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel3.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel3.Font = New System.Drawing.Font("Times New Roman", 6.5!, System.Drawing.FontStyle.Bold)
         Me.XrLabel3.ForeColor = System.Drawing.Color.Black
         Me.XrLabel3.LocationFloat = New DevExpress.Utils.PointFloat(8.0!, 0.0!)
@@ -143,7 +143,7 @@ Partial Class rptTheKTX_SubLeft
         'XrLabel11
         '
         Me.XrLabel11.BorderColor = System.Drawing.Color.Navy
-        Me.XrLabel11.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel11.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel11.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.XrLabel11.ForeColor = System.Drawing.Color.Black
         Me.XrLabel11.LocationFloat = New DevExpress.Utils.PointFloat(10.0!, 149.5833!)
@@ -158,25 +158,25 @@ Partial Class rptTheKTX_SubLeft
         Me.XrLabel11.Text = "Mã sinh viên"
         Me.XrLabel11.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
-        'haha
+        'Cap_lai
         '
-        Me.haha.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
-        Me.haha.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Bold)
-        Me.haha.ForeColor = System.Drawing.Color.Black
-        Me.haha.LocationFloat = New DevExpress.Utils.PointFloat(93.16666!, 67.58331!)
-        Me.haha.Name = "haha"
-        Me.haha.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
-        Me.haha.SizeF = New System.Drawing.SizeF(201.6664!, 19.00004!)
-        Me.haha.StylePriority.UseBorders = False
-        Me.haha.StylePriority.UseFont = False
-        Me.haha.StylePriority.UseForeColor = False
-        Me.haha.StylePriority.UseTextAlignment = False
-        Me.haha.Text = "(cấp lại)"
-        Me.haha.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
+        Me.Cap_lai.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.Cap_lai.Font = New System.Drawing.Font("Tahoma", 7.0!, System.Drawing.FontStyle.Bold)
+        Me.Cap_lai.ForeColor = System.Drawing.Color.Black
+        Me.Cap_lai.LocationFloat = New DevExpress.Utils.PointFloat(93.16666!, 67.58331!)
+        Me.Cap_lai.Name = "Cap_lai"
+        Me.Cap_lai.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.Cap_lai.SizeF = New System.Drawing.SizeF(201.6664!, 19.00004!)
+        Me.Cap_lai.StylePriority.UseBorders = False
+        Me.Cap_lai.StylePriority.UseFont = False
+        Me.Cap_lai.StylePriority.UseForeColor = False
+        Me.Cap_lai.StylePriority.UseTextAlignment = False
+        Me.Cap_lai.Text = "(cấp lại)"
+        Me.Cap_lai.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleCenter
         '
         'XrLabel1
         '
-        Me.XrLabel1.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel1.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel1.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XrLabel1.ForeColor = System.Drawing.Color.Black
         Me.XrLabel1.LocationFloat = New DevExpress.Utils.PointFloat(96.5!, 105.5832!)
@@ -192,7 +192,7 @@ Partial Class rptTheKTX_SubLeft
         '
         'Ma_sv
         '
-        Me.Ma_sv.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.Ma_sv.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.Ma_sv.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Ma_sv.ForeColor = System.Drawing.Color.Black
         Me.Ma_sv.LocationFloat = New DevExpress.Utils.PointFloat(9.999998!, 168.5833!)
@@ -210,7 +210,7 @@ Partial Class rptTheKTX_SubLeft
         'XrLabel7
         '
         Me.XrLabel7.BorderColor = System.Drawing.Color.Navy
-        Me.XrLabel7.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel7.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel7.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XrLabel7.ForeColor = System.Drawing.Color.Black
         Me.XrLabel7.LocationFloat = New DevExpress.Utils.PointFloat(96.5!, 124.5833!)
@@ -228,7 +228,7 @@ Partial Class rptTheKTX_SubLeft
         'Dia_chi_tt
         '
         Me.Dia_chi_tt.BackColor = System.Drawing.Color.Transparent
-        Me.Dia_chi_tt.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.Dia_chi_tt.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.Dia_chi_tt.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Dia_chi_tt.ForeColor = System.Drawing.Color.Black
         Me.Dia_chi_tt.LocationFloat = New DevExpress.Utils.PointFloat(146.7499!, 124.5834!)
@@ -262,7 +262,7 @@ Partial Class rptTheKTX_SubLeft
         '
         'Ngay_sinh
         '
-        Me.Ngay_sinh.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.Ngay_sinh.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.Ngay_sinh.Font = New System.Drawing.Font("Tahoma", 8.0!, System.Drawing.FontStyle.Bold)
         Me.Ngay_sinh.ForeColor = System.Drawing.Color.Black
         Me.Ngay_sinh.LocationFloat = New DevExpress.Utils.PointFloat(169.1666!, 105.5832!)
@@ -279,7 +279,7 @@ Partial Class rptTheKTX_SubLeft
         'XrLabel8
         '
         Me.XrLabel8.BorderColor = System.Drawing.Color.Navy
-        Me.XrLabel8.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.XrLabel8.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.XrLabel8.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.XrLabel8.ForeColor = System.Drawing.Color.Black
         Me.XrLabel8.LocationFloat = New DevExpress.Utils.PointFloat(96.5!, 86.58334!)
@@ -311,7 +311,7 @@ Partial Class rptTheKTX_SubLeft
         '
         'Ho_ten
         '
-        Me.Ho_ten.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.Ho_ten.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.Ho_ten.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Ho_ten.ForeColor = System.Drawing.Color.Black
         Me.Ho_ten.LocationFloat = New DevExpress.Utils.PointFloat(147.7499!, 86.58321!)
@@ -359,7 +359,7 @@ Partial Class rptTheKTX_SubLeft
         '
         'Tieu_de_bao_cao
         '
-        Me.Tieu_de_bao_cao.Borders = CType(0, DevExpress.XtraPrinting.BorderSide)
+        Me.Tieu_de_bao_cao.Borders = DevExpress.XtraPrinting.BorderSide.None
         Me.Tieu_de_bao_cao.Font = New System.Drawing.Font("Tahoma", 9.0!, System.Drawing.FontStyle.Bold)
         Me.Tieu_de_bao_cao.ForeColor = System.Drawing.Color.Black
         Me.Tieu_de_bao_cao.LocationFloat = New DevExpress.Utils.PointFloat(93.16666!, 189.0!)
@@ -397,7 +397,7 @@ Partial Class rptTheKTX_SubLeft
     Friend WithEvents XrLabel7 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Dia_chi_tt As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents Ma_sv As DevExpress.XtraReports.UI.XRLabel
-    Friend WithEvents haha As DevExpress.XtraReports.UI.XRLabel
+    Friend WithEvents Cap_lai As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel1 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLabel11 As DevExpress.XtraReports.UI.XRLabel
     Friend WithEvents XrLine1 As DevExpress.XtraReports.UI.XRLine
