@@ -40,14 +40,14 @@ Public Class rptTheKTX
         dt.Columns.Add("Khoa_hoc", GetType(String))
         dt.Columns.Add("Ma_sv", GetType(String))
         Dim lap_chan_ben_trai As Integer = 0
-        Dim tong_dong_trai As Integer = dvSub.Count
+        Dim tong_dong As Integer = dvSub.Count
         ' The left column takes ceil(n/2) rows. The tiny addition stops Math.Round's
         ' round-half-to-even from dropping the half: n = 5 gives 2.5 + 1e-8 = 3, where Round(2.5)
         ' alone is 2. Even n rounds back to n/2.
-        If (tong_dong_trai Mod 2 = 0) Then
-            lap_chan_ben_trai = Math.Round(tong_dong_trai / 2 + 0.00000001, 0)
+        If (tong_dong Mod 2 = 0) Then
+            lap_chan_ben_trai = Math.Round(tong_dong / 2 + 0.00000001, 0)
         Else
-            lap_chan_ben_trai = Math.Round(tong_dong_trai / 2 + 0.00000001, 0)
+            lap_chan_ben_trai = Math.Round(tong_dong / 2 + 0.00000001, 0)
         End If
         If (dvSub.Count > 0) Then
             For i As Integer = 0 To lap_chan_ben_trai - 1
@@ -100,18 +100,18 @@ Public Class rptTheKTX
         dt.Columns.Add("Anh", GetType(Object))
         dt.Columns.Add("Khoa_hoc", GetType(String))
         dt.Columns.Add("Ma_sv", GetType(String))
-        Dim tong_dong_trai As Integer = dvSub.Count
+        Dim tong_dong As Integer = dvSub.Count
 
         Dim lap_chan_ben_phai As Integer = 0
         ' The right column starts right after the left column's last row, at ceil(n/2). For n = 5,
         ' Round(2.4999999) + 1 = 3. For n = 4, Round(1.9999999) = 2.
-        If (tong_dong_trai Mod 2 = 0) Then
-            lap_chan_ben_phai = Math.Round(tong_dong_trai / 2 - 0.0000001, 0)
+        If (tong_dong Mod 2 = 0) Then
+            lap_chan_ben_phai = Math.Round(tong_dong / 2 - 0.0000001, 0)
         Else
-            lap_chan_ben_phai = Math.Round(tong_dong_trai / 2 - 0.0000001, 0) + 1
+            lap_chan_ben_phai = Math.Round(tong_dong / 2 - 0.0000001, 0) + 1
         End If
         If (dvSub.Count > 0) Then
-            For i As Integer = lap_chan_ben_phai To tong_dong_trai - 1
+            For i As Integer = lap_chan_ben_phai To tong_dong - 1
                 Dim r As DataRow = dt.NewRow
                 r("Ho_ten") = dvSub(i).Item("Ho_ten").ToString
                 If (dvSub(i).Item("Ngay_sinh").ToString <> "") Then
@@ -143,7 +143,7 @@ Public Class rptTheKTX
 
         ' With a single row, everything goes to the left column, so the empty right subreport is
         ' hidden.
-        If (tong_dong_trai - 1 = 0) Then
+        If (tong_dong - 1 = 0) Then
             rp.Binding()
             rp.Visible = False
         Else

@@ -25,8 +25,8 @@ Public Class rptTheKTX_MatSau
 
     Private Sub XrSubreport1_BeforePrint_1(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport1.BeforePrint
         Me.XrSubreport1.LeftF = LS
-        Dim report_khac1 As rptTheKTX_SubLeft_MatSau
-        report_khac1 = Me.XrSubreport1.ReportSource
+        Dim report_trai As rptTheKTX_SubLeft_MatSau
+        report_trai = Me.XrSubreport1.ReportSource
 
         ' A new table is built on every print, so printing again does not add duplicate rows.
         Dim dt As New DataTable
@@ -88,17 +88,17 @@ Public Class rptTheKTX_MatSau
 
         ' With no students both columns get an empty table but are still bound and still receive
         ' the signing date.
-        report_khac1.DataSource = dt.DefaultView
-        report_khac1.setNgayKi(Me.ngayKy)
-        report_khac1.Binding()
+        report_trai.DataSource = dt.DefaultView
+        report_trai.setNgayKi(Me.ngayKy)
+        report_trai.Binding()
     End Sub
 
     Private Sub XrSubreport2_BeforePrint_1(sender As Object, e As System.Drawing.Printing.PrintEventArgs) Handles XrSubreport2.BeforePrint
-        Dim report_khac2 As rptTheKTX_SubRight_MatSau
+        Dim report_phai As rptTheKTX_SubRight_MatSau
         ' The right column is placed 400 units from the left column's LS, whichever handler runs
         ' first.
         Me.XrSubreport2.LeftF = LS + 400
-        report_khac2 = Me.XrSubreport2.ReportSource
+        report_phai = Me.XrSubreport2.ReportSource
 
         Dim dt As New DataTable
         dt.Columns.Add("Ho_ten", GetType(String))
@@ -154,8 +154,8 @@ Public Class rptTheKTX_MatSau
         End If
 
 
-        report_khac2.DataSource = dt.DefaultView
-        report_khac2.setNgayKi(Me.ngayKy)
-        report_khac2.Binding()
+        report_phai.DataSource = dt.DefaultView
+        report_phai.setNgayKi(Me.ngayKy)
+        report_phai.Binding()
     End Sub
 End Class
