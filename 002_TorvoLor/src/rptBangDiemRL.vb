@@ -10,7 +10,7 @@ Public Class rptBangDiemRL
     Dim mdtSinhVien As DataTable
 
     Dim mSL_SX As Integer = 0
-    Dim mSL_Gioi As Integer = 0
+    Dim mSL_Tot As Integer = 0
     Dim mSL_Kha As Integer = 0
     Dim mSL_TBK As Integer = 0
     Dim mTB As Integer = 0
@@ -40,7 +40,7 @@ Public Class rptBangDiemRL
         Binding()
         ' The counters are filled by getDiemRL, so they can only be shown after it has run.
         SL_XS.Text = mSL_SX
-        Sl_Tot.Text = mSL_Gioi
+        Sl_Tot.Text = mSL_Tot
         SL_Kha.Text = mSL_Kha
         SL_TBK.Text = mSL_TBK
         SL_TB.Text = mTB
@@ -82,7 +82,7 @@ Public Class rptBangDiemRL
         ' Nien_khoa must hold at least nine characters in the form "YYYY-YYYY", and the class must
         ' exist. Otherwise Rows(0) or Substring throws.
         Dim str As String = CStr(Connect.SelectTable("Select Nien_khoa from galraro_lop where ID_lop = " & CLng(mID_lop)).Rows(0)(0))
-        Dim namgiadinh As Integer = CInt(str.Substring(0, 4))
+        Dim nambatdau As Integer = CInt(str.Substring(0, 4))
         Dim namketthuc As Integer = CInt(str.Substring(5, 4)) '1 cua 2015-2016 
         Dim dvKyLuat As DataView = getKyLuat(ID_sv).DefaultView
         Dim dvKThuong As DataView = getKhenThuong(ID_sv).DefaultView
@@ -91,7 +91,7 @@ Public Class rptBangDiemRL
         Dim listNamHoc As List(Of String) = New List(Of String)
         ' Builds one row per school year, and the end year only closes the last span. For example,
         ' "2015-2018" gives 2015-2016, 2016-2017 and 2017-2018.
-        For i = namgiadinh To namketthuc - 1
+        For i = nambatdau To namketthuc - 1
             Dim strNamHoc As String = i.ToString & "-" & (i + 1).ToString
             Dim dtDiemHocKy As DataTable = Connect.SelectTable("select * from MARK_DiemRenLuyen where ID_sv = " & ID_sv & " AND Nam_hoc = '" & strNamHoc & "' Order by Nam_hoc, Hoc_ky")
             Dim dvDiemHocKy As DataView = dtDiemHocKy.DefaultView
@@ -106,14 +106,14 @@ Public Class rptBangDiemRL
                     ' When a semester has several rows, only the first one after the row filter is
                     ' used.
                     If dvDiemHocKy.Count > 0 Then
-                        drNewRow("Diem_HK1") = IIf(dvDiemHocKy.Count > 0, dvDiemHocKy(0)("Diem"), 0)
+                        drNewRow("Diem_HK1") = dvDiemHocKy(0)("Diem")
                     Else : drNewRow("Diem_HK1") = 0
                     End If
                     drNewRow("XL_HK1") = getXepLoai(drNewRow("Diem_HK1"))
                     'Hoc ky 2
                     dvDiemHocKy.RowFilter = "Nam_hoc = '" & strNamHoc & "' AND Hoc_ky = 2"
                     If dvDiemHocKy.Count > 0 Then
-                        drNewRow("Diem_HK2") = IIf(dvDiemHocKy.Count > 0, dvDiemHocKy(0)("Diem"), 0)
+                        drNewRow("Diem_HK2") = dvDiemHocKy(0)("Diem")
                     Else : drNewRow("Diem_HK2") = 0
                     End If
                     drNewRow("XL_HK2") = getXepLoai(drNewRow("Diem_HK2"))
@@ -180,7 +180,7 @@ Public Class rptBangDiemRL
                 Case "Xuất sắc"
                     mSL_SX += 1
                 Case "Tốt"
-                    mSL_Gioi += 1
+                    mSL_Tot += 1
                 Case "Khá"
                     mSL_Kha += 1
                 Case "TB. Khá"
@@ -196,7 +196,7 @@ Public Class rptBangDiemRL
                 Case "Xuất sắc"
                     mSL_SX += 1
                 Case "Tốt"
-                    mSL_Gioi += 1
+                    mSL_Tot += 1
                 Case "Khá"
                     mSL_Kha += 1
                 Case "TB. Khá"
@@ -221,7 +221,6 @@ Public Class rptBangDiemRL
     ''' Maps a score to its rank text using the bands in GALRARO_XeploaiRenLuyen.
     ''' </summary>
     Public Function getXepLoai(ByVal Diem As Double) As String
-        Dim rank As String = ""
         ' A zero score takes the rank of the last row as the query returned it, so the row order
         ' of GALRARO_XeploaiRenLuyen decides this case.
         If Diem = 0 Then
@@ -234,7 +233,7 @@ Public Class rptBangDiemRL
                     Return dr.Item("Xep_loai")
                 End If
             Next
-            Return rank
+            Return ""
         End If
 
     End Function
@@ -243,7 +242,6 @@ Public Class rptBangDiemRL
     ''' The RowFilter in getDiemRL needs a Nam_hoc column among the selected columns.
     ''' </summary>
     Public Function getKyLuat(ByVal ID_sv As Integer) As DataTable
-        Dim namhoc As String = ""
         Dim str As String = "select kl.*,hv.* from GALRARO_KyLuatSinhVien klsv " & _
                 " JOIN GALRARO_KyLuat kl ON klsv.ID_ky_luat = kl.ID_ky_luat " & _
                 " JOIN GALRARO_HanhVi hv ON hv.ID_hanh_vi = kl.ID_hanh_vi " & _
